@@ -23,6 +23,8 @@ Partial Public Class frmMain
         g.FillRectangle(p, 80, 42, 175, 10)
         g.FillRectangle(p, 80, 64, 120, 10)
         g.FillRectangle(p, 80, 90, 130, 10)
+        p.Dispose()
+        g.Dispose()
 
     End Sub
 End Class
